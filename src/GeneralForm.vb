@@ -45,26 +45,27 @@ Public Class GeneralForm
                                                redob.Enabled = False
                                            End If
                                        End Sub
-        AddHandler window.SelectionChanged, Sub(sender2, e2)
-
-                                                ' Cut and copy are enabled only while some text is
-                                                ' selected.
-                                                If Not window.SelectedText = "" Then
-                                                    copya.Enabled = True
-                                                    copyb.Enabled = True
-                                                    cuta.Enabled = True
-                                                    cutb.Enabled = True
-
-                                                Else
-                                                    copya.Enabled = False
-                                                    copyb.Enabled = False
-                                                    cuta.Enabled = False
-                                                    cutb.Enabled = False
-                                                End If
-                                            End Sub
+        AddHandler window.SelectionChanged, AddressOf window_SelectionChanged
         AddHandler window.LinkClicked, Sub(sender, e) OpenLink(e.LinkText)
         TabPage2.Controls.Add(window)
         window.Focus()
+    End Sub
+
+    Private Sub window_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+
+        ' Cut and copy are enabled only while some text is selected.
+        If Not CType(sender, RichTextBox).SelectedText = "" Then
+            copya.Enabled = True
+            copyb.Enabled = True
+            cuta.Enabled = True
+            cutb.Enabled = True
+
+        Else
+            copya.Enabled = False
+            copyb.Enabled = False
+            cuta.Enabled = False
+            cutb.Enabled = False
+        End If
     End Sub
 
     Private Sub OpenLink(ByVal linkText As String)
@@ -80,7 +81,7 @@ Public Class GeneralForm
     End Sub
 
     ''' <summary>
-    ''' Builds a tab just like createtextbox, but without the SelectionChanged handler.
+    ''' Builds a tab just like createtextbox.
     ''' </summary>
     Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click, ToolStripButton1.Click
 
@@ -107,6 +108,7 @@ Public Class GeneralForm
                                              redob.Enabled = False
                                          End If
                                      End Sub
+        AddHandler wind.SelectionChanged, AddressOf window_SelectionChanged
         AddHandler wind.LinkClicked, Sub(sender2, e2) OpenLink(e2.LinkText)
         sew.Controls.Add(wind)
         TabControl1.TabPages.Add(sew)
@@ -145,6 +147,7 @@ Public Class GeneralForm
                                                      redob.Enabled = False
                                                  End If
                                              End Sub
+                AddHandler wind.SelectionChanged, AddressOf window_SelectionChanged
                 AddHandler wind.LinkClicked, Sub(sender2, e2) OpenLink(e2.LinkText)
 
                 ' The file is loaded before the tab is added. If LoadFile throws, for example on a
@@ -191,6 +194,39 @@ Public Class GeneralForm
             End If
         End If
     End Sub
+
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click, ToolStripButton4.Click
+        Dim pdl As New PrintDialog
+        pdl.Document = createprintdocument()
+        If pdl.ShowDialog = DialogResult.OK Then
+            pdl.Document.Print()
+        End If
+    End Sub
+
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
+        Dim ppd As New PrintPreviewDialog
+        ppd.Document = createprintdocument()
+        ppd.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' A document of the selected tab's text in its editor's font, drawn inside the margins page by
+    ''' page. Every print or preview starts again from the first character.
+    ''' </summary>
+    Private Function createprintdocument() As System.Drawing.Printing.PrintDocument
+        Dim window As RichTextBox = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox)
+        Dim pd As New System.Drawing.Printing.PrintDocument
+        Dim printed As Integer
+        AddHandler pd.BeginPrint, Sub(sender1, e1) printed = 0
+        AddHandler pd.PrintPage, Sub(sender2, e2)
+                                     Dim chars, lines As Integer
+                                     e2.Graphics.MeasureString(window.Text.Substring(printed), window.Font, e2.MarginBounds.Size, StringFormat.GenericTypographic, chars, lines)
+                                     e2.Graphics.DrawString(window.Text.Substring(printed, chars), window.Font, Brushes.Black, e2.MarginBounds, StringFormat.GenericTypographic)
+                                     printed = printed + chars
+                                     e2.HasMorePages = printed < window.Text.Length
+                                 End Sub
+        Return pd
+    End Function
 
     ''' <summary>
     ''' Handles both the menu item and the toolbar button, acting on the editor of the selected tab.
@@ -241,23 +277,28 @@ Public Class GeneralForm
             ' the insert does not replace what they had copied.
             Clipboard.SetImage(pic)
             CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Paste()
-            System.Windows.Forms.Clipboard.SetDataObject(memoryData)
+            If memoryData Is Nothing Then Clipboard.Clear() Else System.Windows.Forms.Clipboard.SetDataObject(memoryData)
         End If
     End Sub
 
-    Private Sub cutb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cutb.Click
+    Private Sub cutb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cuta.Click, cutb.Click
 
         CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Cut()
     End Sub
 
-    Private Sub copyb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles copyb.Click
+    Private Sub copyb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles copya.Click, copyb.Click
 
         CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Copy()
     End Sub
 
-    Private Sub pasteb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pasteb.Click
+    Private Sub pasteb_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pastea.Click, pasteb.Click
 
         CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Paste()
+    End Sub
+
+    Private Sub SelectAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllToolStripMenuItem.Click
+
+        CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectAll()
     End Sub
 
     Private Sub МаркерToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles МаркерToolStripMenuItem.Click, ToolStripButton6.Click
