@@ -9,7 +9,7 @@ Public Class PrintTests
             Dim secondPage As Integer = -1, againSecondPage As Integer = -1
             ClickAndAnswer(form.PrintPreviewToolStripMenuItem, Sub(dialog)
                                                                    Dim preview = CType(dialog, PrintPreviewDialog).PrintPreviewControl
-                                                                   ' StartPage stops at the last page.
+                                                                   ' StartPage is held below the page count: page 2 stays only if it exists.
                                                                    preview.StartPage = 1
                                                                    secondPage = preview.StartPage
                                                                    preview.InvalidatePreview()
