@@ -151,8 +151,7 @@ Public Class GeneralForm
                 AddHandler wind.LinkClicked, Sub(sender2, e2) OpenLink(e2.LinkText)
 
                 ' The file is loaded before the tab is added. If LoadFile throws, for example on a
-                ' file that is not RTF, the empty catch leaves no tab behind and the user sees
-                ' nothing.
+                ' file that is not RTF, no tab is left behind and the user gets a message.
                 wind.LoadFile(ofd.FileName)
                 sew.Controls.Add(wind)
                 ' The full path becomes the tab title because saving reads it back as the target
@@ -163,7 +162,7 @@ Public Class GeneralForm
                 wind.Focus()
                 Exit Sub
             Catch ex As Exception
-
+                MsgBox("Извините, не удалось открыть файл... Скорее всего, формат файла отличен от RTF или доступ к файлу запрещён(используется другой программой, ограниченные права доступа к файлу).")
             End Try
         Else
             Exit Sub
@@ -174,9 +173,13 @@ Public Class GeneralForm
         If File.Exists(TabControl1.SelectedTab.Text.ToString) Then
             ' Every tab's first control is its RichTextBox, and all handlers below reach the
             ' editor through Controls.Item(0). The tab title is used as the file path. It only
-            ' names an existing file for tabs opened from disk, so new "Безымянный" tabs fall
-            ' through to the dialog.
-            CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SaveFile(TabControl1.SelectedTab.Text)
+            ' names an existing file for tabs opened from disk or saved once, so new "Безымянный"
+            ' tabs fall through to the dialog.
+            Try
+                CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SaveFile(TabControl1.SelectedTab.Text)
+            Catch ex As Exception
+                MsgBox("Извините, не удалось открыть файл... Скорее всего, формат файла отличен от RTF или доступ к файлу запрещён(используется другой программой, ограниченные права доступа к файлу).")
+            End Try
         Else
             Dim sfd As New SaveFileDialog
             sfd.Filter = "Текстовый документ(*.rtf)|*.rtf"
@@ -184,6 +187,7 @@ Public Class GeneralForm
             If sfd.ShowDialog = DialogResult.OK Then
                 Try
                     CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SaveFile(sfd.FileName)
+                    TabControl1.SelectedTab.Text = sfd.FileName
                 Catch ex As Exception
                     ' A failed save shows this message and leaves the document unchanged in the
                     ' tab.
@@ -278,6 +282,7 @@ Public Class GeneralForm
             Clipboard.SetImage(pic)
             CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Paste()
             If memoryData Is Nothing Then Clipboard.Clear() Else System.Windows.Forms.Clipboard.SetDataObject(memoryData)
+            pic.Dispose()
         End If
     End Sub
 
@@ -337,7 +342,9 @@ Public Class GeneralForm
     Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bold.Click
         ' The font is rebuilt with a single style. Turning bold on or off therefore also clears
         ' italic or underline on the selection. The same applies to the italic and underline
-        ' handlers.
+        ' handlers. A selection over several fonts has no SelectionFont, so it takes the editor's
+        ' font first.
+        If CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont Is Nothing Then CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Font
         If CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Bold Then
             Dim fontname = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Name
             Dim fontsize = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Size
@@ -350,6 +357,7 @@ Public Class GeneralForm
     End Sub
 
     Private Sub italic_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles italic.Click
+        If CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont Is Nothing Then CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Font
         If CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Italic Then
             Dim fontname = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Name
             Dim fontsize = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Size
@@ -362,6 +370,7 @@ Public Class GeneralForm
     End Sub
 
     Private Sub underline_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles underline.Click
+        If CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont Is Nothing Then CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).Font
         If CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Underline Then
             Dim fontname = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Name
             Dim fontsize = CType(TabControl1.SelectedTab.Controls.Item(0), RichTextBox).SelectionFont.Size
