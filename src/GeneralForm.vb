@@ -339,7 +339,7 @@ Public Class GeneralForm
         End If
     End Sub
 
-    Private Sub ToolStripButton5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bold.Click
+    Private Sub bold_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bold.Click
         ' The font is rebuilt with a single style. Turning bold on or off therefore also clears
         ' italic or underline on the selection. The same applies to the italic and underline
         ' handlers. A selection over several fonts has no SelectionFont, so it takes the editor's
