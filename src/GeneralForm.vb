@@ -85,7 +85,7 @@ Public Class GeneralForm
     ''' </summary>
     Private Sub NewToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click, ToolStripButton1.Click
 
-        Dim sew As New TabPage With {
+        Dim page As New TabPage With {
                        .Text = "Безымянный " & dc.ToString
                        }
         Dim wind As New RichTextBox With {
@@ -110,9 +110,9 @@ Public Class GeneralForm
                                      End Sub
         AddHandler wind.SelectionChanged, AddressOf window_SelectionChanged
         AddHandler wind.LinkClicked, Sub(sender2, e2) OpenLink(e2.LinkText)
-        sew.Controls.Add(wind)
-        TabControl1.TabPages.Add(sew)
-        TabControl1.SelectedTab = sew
+        page.Controls.Add(wind)
+        TabControl1.TabPages.Add(page)
+        TabControl1.SelectedTab = page
         wind.Focus()
         ' This is bumped only after the tab has been added, so the number in the title matches the
         ' value used.
@@ -126,7 +126,7 @@ Public Class GeneralForm
         ofd.Multiselect = False
         If ofd.ShowDialog = DialogResult.OK Then
             Try
-                Dim sew As New TabPage
+                Dim page As New TabPage
                 Dim wind As New RichTextBox With {
                 .BorderStyle = BorderStyle.None,
                 .Dock = DockStyle.Fill}
@@ -153,12 +153,12 @@ Public Class GeneralForm
                 ' The file is loaded before the tab is added. If LoadFile throws, for example on a
                 ' file that is not RTF, no tab is left behind and the user gets a message.
                 wind.LoadFile(ofd.FileName)
-                sew.Controls.Add(wind)
+                page.Controls.Add(wind)
                 ' The full path becomes the tab title because saving reads it back as the target
                 ' file.
-                sew.Text = ofd.FileName
-                TabControl1.TabPages.Add(sew)
-                TabControl1.SelectedTab = sew
+                page.Text = ofd.FileName
+                TabControl1.TabPages.Add(page)
+                TabControl1.SelectedTab = page
                 wind.Focus()
                 Exit Sub
             Catch ex As Exception
