@@ -170,7 +170,7 @@ Public Class GeneralForm
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click, ToolStripButton3.Click
-        If File.Exists(TabControl1.SelectedTab.Text.ToString) Then
+        If File.Exists(TabControl1.SelectedTab.Text) Then
             ' Every tab's first control is its RichTextBox, and all handlers below reach the
             ' editor through Controls.Item(0). The tab title is used as the file path. It only
             ' names an existing file for tabs opened from disk or saved once, so new "Безымянный"
